@@ -237,6 +237,7 @@ Partial Public Class Code_Breaker_Form
         ModeMessage.Text = ""
         ModeMessage.Visible = False
         Start.Visible = True
+        Instructions.Visible = True
         'Stop any timer action and hide the progress bar
         SPB.Visible = False
         ' Turning the timer off stops any further ticks while the board is being reset.

@@ -168,7 +168,7 @@ Public Class GameTests
     Public Sub Play_Again_Resets_The_Board()
         StartGame(Game.Easy, 1, 2, 3, 4)
         Guess(Game, 1, 3, 2, 5)
-        Game.GiveUp.PerformClick()
+        Guess(Game, 1, 2, 3, 4)
         Game.Restart.PerformClick()
         Assert.Equal({Grey, Grey, Grey, Grey}, Row(Game, "Guess1"))
         Assert.Equal({Grey, Grey, Grey, Grey}, Row(Game, "Indicator1"))
@@ -176,7 +176,8 @@ Public Class GameTests
         Assert.Equal({Color.LightGray, Color.LightGray, Color.LightGray, Color.LightGray}, Row(Game, "Code"))
         Assert.Equal(1, Game.Current_Try)
         Assert.Equal({0, 0, 0, 0}, Game.Tries.Skip(1))
-        Assert.True(Game.Start.Visible AndAlso Game.Colour1.Enabled AndAlso Game.Guess1.Enabled)
+        Assert.True(Game.Start.Visible AndAlso Game.Instructions.Visible AndAlso Game.PlayModeBox.Visible)
+        Assert.True(Game.Colour1.Enabled AndAlso Game.Guess1.Enabled)
         Assert.False(Game.Restart.Visible)
     End Sub
 
