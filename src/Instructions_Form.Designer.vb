@@ -34,8 +34,7 @@ Partial Class Instructions_Form
         Me.Rules.Multiline = True
         Me.Rules.Name = "Rules"
         Me.Rules.ReadOnly = True
-        Me.Rules.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
-        Me.Rules.Size = New System.Drawing.Size(350, 490)
+        Me.Rules.Size = New System.Drawing.Size(350, 430)
         Me.Rules.TabIndex = 1
         Me.Rules.TabStop = False
         Me.Rules.Text = "The computer has hidden a code of four pegs, each one of nine colours. A colour may be used more than once." & vbCrLf & vbCrLf & _
@@ -53,7 +52,7 @@ Partial Class Instructions_Form
         Me.Back.BackColor = System.Drawing.SystemColors.Control
         Me.Back.Cursor = System.Windows.Forms.Cursors.Hand
         Me.Back.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Back.Location = New System.Drawing.Point(143, 516)
+        Me.Back.Location = New System.Drawing.Point(143, 455)
         Me.Back.Name = "Back"
         Me.Back.Size = New System.Drawing.Size(89, 23)
         Me.Back.TabIndex = 0

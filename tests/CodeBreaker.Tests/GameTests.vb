@@ -26,8 +26,11 @@ Public Class GameTests
     End Sub
 
     Private Sub AssertBoardLocked()
+        'A click on the locked palette selects nothing
+        Dim Colour_Before As Integer = Game.Current_Colour
+        ClickPeg(Game, "Colour" & (Colour_Before Mod 9 + 1))
+        Assert.Equal(Colour_Before, Game.Current_Colour)
         Assert.False(Game.Guess1.Enabled)
-        Assert.False(Game.Colour1.Enabled)
         Assert.True(Game.Restart.Visible)
         Assert.False(Game.TryIt.Visible)
         Assert.False(Game.GiveUp.Visible)
