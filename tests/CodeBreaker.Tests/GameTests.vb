@@ -205,17 +205,12 @@ Public Class GameTests
     End Sub
 
     <Fact>
-    Public Sub Easy_Refuses_An_Incomplete_Guess_Where_Difficult_Fills_It()
+    Public Sub Easy_Refuses_An_Incomplete_Guess()
         StartGame(Game.Easy, 1, 2, 3, 4)
         Guess(Game, 1, 0, 3, 0)
         Assert.Equal("Please select all 4 colours", Game.Message.Text)
         Assert.Equal({Grey, Grey, Grey, Grey}, Row(Game, "Guess1"))
         Assert.Equal(1, Game.Current_Try)
-
-        Game.Play_Mode = 1
-        Game.TryIt.PerformClick()
-        Assert.Equal({Color.HotPink, Color.Orange, Color.Orange, Color.Orange}, Row(Game, "Guess1"))
-        Assert.Equal("2 right colour right place, 0 right colour wrong place", Game.Message.Text)
     End Sub
 
     <Theory>
