@@ -50,6 +50,9 @@ Public Class GameTests
         Assert.All(Game.Codes.Skip(1), Sub(Code) Assert.InRange(Code, 1, 9))
         Assert.True(Game.Instructions.Visible AndAlso Game.Finish.Visible AndAlso Game.Start.Visible AndAlso Game.PlayModeBox.Visible)
         Assert.False(Game.TryIt.Visible OrElse Game.GiveUp.Visible OrElse Game.Restart.Visible)
+        'The start screen's controls lie whole within the window once it is scaled to its font
+        Assert.All(New Control() {Game.Instructions, Game.Finish, Game.Start, Game.PlayModeBox},
+                   Sub(Shown) Assert.True(Game.ClientRectangle.Contains(Shown.Bounds), Shown.Name))
     End Sub
 
     <Fact>
