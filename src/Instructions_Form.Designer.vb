@@ -34,7 +34,8 @@ Partial Class Instructions_Form
         Me.Rules.Multiline = True
         Me.Rules.Name = "Rules"
         Me.Rules.ReadOnly = True
-        Me.Rules.Size = New System.Drawing.Size(350, 430)
+        Me.Rules.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.Rules.Size = New System.Drawing.Size(350, 490)
         Me.Rules.TabIndex = 1
         Me.Rules.TabStop = False
         Me.Rules.Text = "The computer has hidden a code of four pegs, each one of nine colours. A colour may be used more than once." & vbCrLf & vbCrLf & _
@@ -52,7 +53,7 @@ Partial Class Instructions_Form
         Me.Back.BackColor = System.Drawing.SystemColors.Control
         Me.Back.Cursor = System.Windows.Forms.Cursors.Hand
         Me.Back.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Back.Location = New System.Drawing.Point(143, 455)
+        Me.Back.Location = New System.Drawing.Point(143, 516)
         Me.Back.Name = "Back"
         Me.Back.Size = New System.Drawing.Size(89, 23)
         Me.Back.TabIndex = 0
@@ -64,11 +65,11 @@ Partial Class Instructions_Form
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Fixed3D
         Me.ClientSize = New System.Drawing.Size(374, 555)
         Me.ControlBox = False
         Me.Controls.Add(Me.Back)
         Me.Controls.Add(Me.Rules)
-        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Fixed3D
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.Name = "Instructions_Form"
