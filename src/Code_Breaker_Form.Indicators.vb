@@ -5,11 +5,6 @@ Partial Public Class Code_Breaker_Form
 
     'Sets the appearence of the indicators
     Private Sub Fill_Indicator(ByVal Indicator, ByVal Colour)
-        ' Both parameters are untyped, so they arrive as Object and are bound late. Indicator must
-        ' be the exact name of one of the 48 peg fields, given as a string. Colour must hold a
-        ' System.Drawing.Color at run time, because it is assigned straight to FillColor. Neither
-        ' Select Case has a Case Else, so a name that matches no peg changes nothing and raises no
-        ' error.
         Select Case Indicator
             ' Each name is "Indicator", then the row number, then the peg position 1 to 4 within
             ' that row. For example, Indicator32 is row 3, peg 2.
@@ -104,8 +99,6 @@ Partial Public Class Code_Breaker_Form
                 Indicator113.FillColor = Colour
             Case "Indicator114"
                 Indicator114.FillColor = Colour
-            ' Row 12 is the last row. A name such as Indicator131 matches nothing here, so that
-            ' peg keeps its current look.
             Case "Indicator121"
                 Indicator121.FillColor = Colour
             Case "Indicator122"
@@ -118,9 +111,7 @@ Partial Public Class Code_Breaker_Form
 
         ' Setting FillColor alone is not enough when a peg has a gradient style, because the shape
         ' then blends FillColor with its gradient colour. Clearing the style makes the peg show
-        ' Colour as a solid fill. This list must name the same 48 pegs as the one above. A peg
-        ' added to only one list would get its colour but keep its gradient, or lose its gradient
-        ' but keep its old colour.
+        ' Colour as a solid fill. This list must name the same 48 pegs as the one above.
         Select Case Indicator
             Case "Indicator11"
                 Indicator11.FillGradientStyle = FillGradientStyle.None

@@ -1,11 +1,6 @@
 Partial Public Class Code_Breaker_Form
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Prepares a fresh game. Colours(i) must hold the same colour as palette ColourI, because
-    ''' Reveal_Code looks up each code number in Colours; index 0 is never set here. The palette is
-    ''' refilled before SelectedColour copies Colour1, so the selection always starts as PINK.
-    ''' </summary>
     Private Sub Reset_Form()
         'Resets all the colours in the UI
 
@@ -193,19 +188,14 @@ Partial Public Class Code_Breaker_Form
 
         'Regenerate Codes and reset Tries array to zero
         Call Randomize()
-        ' Greying the four code pegs hides any code shown by Reveal_Code in the last game. The
-        ' Randomize call above seeds Rnd from the system timer, so each game gets a different
-        ' code.
+        ' Greying the four code pegs hides any code shown by Reveal_Code in the last game.
         Code1.FillColor = LIGHT_GREY
         Code2.FillColor = LIGHT_GREY
         Code3.FillColor = LIGHT_GREY
         Code4.FillColor = LIGHT_GREY
         For code_no As Integer = 1 To 4
-            ' Rnd returns a value in [0, 1), so 9 * Rnd() + 1 lies in [1, 10) and Int truncates it
-            ' to 1..9, one valid index into Colours. For example, Rnd() = 0.42 gives 4.78, so the
-            ' code is 4, YELLOW. Each slot is drawn on its own, so a code may repeat a colour.
+            ' A colour number 1 to 9, drawn for each slot on its own, so a code may repeat a colour.
             Codes(code_no) = CInt(Int(9 * Rnd() + 1))
-            ' Each slot's Tries count goes back to zero along with its new code.
             Tries(code_no) = 0
         Next
 
@@ -214,7 +204,6 @@ Partial Public Class Code_Breaker_Form
         Code2.Enabled = True
         Code3.Enabled = True
         Code4.Enabled = True
-        ' Only the first guess row is enabled again here; Current_Try = 1 points at that row.
         Guess1.Enabled = True
         Guess2.Enabled = True
         Guess3.Enabled = True
@@ -240,15 +229,10 @@ Partial Public Class Code_Breaker_Form
         Instructions.Visible = True
         'Stop any timer action and hide the progress bar
         SPB.Visible = False
-        ' Turning the timer off stops any further ticks while the board is being reset.
         Timer.Enabled = False
 
     End Sub
 
-    ''' <summary>
-    ''' Reset_Form hides Restart, which Start_Again gave the focus, so the focus is moved to the
-    ''' first palette peg rather than left on a hidden button.
-    ''' </summary>
     Private Sub Restart_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Restart.Click
         'Reset the form state
         Reset_Form()
@@ -260,10 +244,6 @@ Partial Public Class Code_Breaker_Form
         Message.Text = ""
     End Sub
 
-    ''' <summary>
-    ''' Each Codes entry is a colour number 1..9 and picks the matching entry in Colours, so
-    ''' Reset_Form must have filled Codes before this runs.
-    ''' </summary>
     Private Sub Reveal_Code()
         'Reveals the code by populating the answer building-line
         Code1.FillColor = Colours(Codes(1))
@@ -303,8 +283,6 @@ Partial Public Class Code_Breaker_Form
         Colour7.Enabled = False
         Colour8.Enabled = False
         Colour9.Enabled = False
-        ' Restart must be made visible before Focus is called, because a hidden control cannot
-        ' take focus.
         Restart.Visible = True
         TryIt.Visible = False
         'Focus on the restart button for a new game

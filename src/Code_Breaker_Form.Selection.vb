@@ -9,8 +9,7 @@ Partial Public Class Code_Breaker_Form
       Beep()
     Else
       Dim tempname As String
-      ' This handler is shared by all nine palette shapes, so the sender is matched by Name. A
-      ' shape whose name matches none of them changes nothing.
+      ' This handler is shared by all nine palette shapes, so the sender is matched by Name.
       tempname = CType(sender, Microsoft.VisualBasic.PowerPacks.OvalShape).Name
       If tempname = Colour1.Name Then
         Current_Colour = 1
@@ -44,9 +43,6 @@ Partial Public Class Code_Breaker_Form
     End If
   End Sub
 
-  ''' <summary>
-  ''' The End statement stops the application at once, without raising the form's closing events.
-  ''' </summary>
   Private Sub Finish_Click(sender As Object, e As EventArgs) Handles Finish.Click
     End
   End Sub
@@ -58,10 +54,6 @@ Partial Public Class Code_Breaker_Form
     Me.UpdateStyles()
   End Sub
 
-  ''' <summary>
-  ''' The code is revealed before Start_Again runs. Message is set last, so this text replaces any
-  ''' message set by the calls above.
-  ''' </summary>
   Private Sub GiveUp_Click(sender As Object, e As EventArgs) Handles GiveUp.Click
     Instructions.Visible = True
     Reveal_Code()
@@ -70,10 +62,6 @@ Partial Public Class Code_Breaker_Form
     Message.Text = "Sorry you gave up - better luck next time"
   End Sub
 
-  ''' <summary>
-  ''' Each slot takes the current selection's fill and its palette index. If no colour has been
-  ''' picked yet, the slot records 0.
-  ''' </summary>
   Private Sub GuessSelect_Click(sender As Object, e As EventArgs) Handles Guess2.Click, Guess1.Click, Guess4.Click, Guess3.Click
     If Start.Visible = True Then
       Message.Text = "Tsk, game not started - Press the start button"

@@ -2,8 +2,6 @@ Partial Public Class Code_Breaker_Form
     Inherits Form
 
     Private Sub TryIt_Click(sender As Object, e As EventArgs) Handles TryIt.Click
-        ' Static keeps these between clicks, but both are fully overwritten below before use, so
-        ' nothing carries over from the last guess. Index 0 is never used.
         Static Code_Left(4) As Integer
         Static Try_Left(4) As Integer
         'Check each guess has a colour selected

@@ -2,20 +2,13 @@
 Partial Public Class Code_Breaker_Form
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Control fields are declared without New and hold Nothing until assigned, so no statement
-    ''' that touches a control may come before InitializeComponent.
-    ''' </summary>
     Public Sub New()
         InitializeComponent()
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' Finally makes the base Dispose run even when disposing the container throws.
         Try
-            ' AndAlso skips the call when components is Nothing. When disposing is False the call
-            ' comes from finalization, where other managed objects must not be touched.
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
@@ -76,10 +69,6 @@ Partial Public Class Code_Breaker_Form
     Friend WithEvents RectangleShape13 As Microsoft.VisualBasic.PowerPacks.RectangleShape
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents RectangleShape14 As Microsoft.VisualBasic.PowerPacks.RectangleShape
-    ''' <summary>
-    ''' Guess1 to Guess4 carry a single digit, so they stand outside the two-part numbering used by
-    ''' Guess11 to Guess124.
-    ''' </summary>
     Friend WithEvents Guess1 As Microsoft.VisualBasic.PowerPacks.OvalShape
     Friend WithEvents Guess2 As Microsoft.VisualBasic.PowerPacks.OvalShape
     Friend WithEvents Guess4 As Microsoft.VisualBasic.PowerPacks.OvalShape
@@ -115,10 +104,6 @@ Partial Public Class Code_Breaker_Form
     Friend WithEvents RectangleShape28 As Microsoft.VisualBasic.PowerPacks.RectangleShape
     Friend WithEvents RectangleShape30 As Microsoft.VisualBasic.PowerPacks.RectangleShape
     Friend WithEvents Start As System.Windows.Forms.Button
-    ''' <summary>
-    ''' Inside this class the bare name Timer means this field, hiding both the Timer type and the
-    ''' Visual Basic Timer function; reach those by their full names.
-    ''' </summary>
     Friend WithEvents Timer As System.Windows.Forms.Timer
     Friend WithEvents PlayModeBox As System.Windows.Forms.GroupBox
     Friend WithEvents Fiendish As System.Windows.Forms.RadioButton
@@ -130,12 +115,6 @@ Partial Public Class Code_Breaker_Form
 
     'Declares the colours used
     Public PINK As System.Drawing.Color = Color.HotPink
-    ''' <summary>
-    ''' Field initializers run after the base constructor and before InitializeComponent, so these
-    ''' colours already hold their values when designer code runs. They are Public fields, not
-    ''' Const, so any code can reassign them. The names do not always match the framework colour:
-    ''' PALE_BLUE is CadetBlue and SAGE is Teal.
-    ''' </summary>
     Public RED As System.Drawing.Color = Color.Red
     Public GREEN As System.Drawing.Color = Color.Green
     Public YELLOW As System.Drawing.Color = Color.Yellow
@@ -150,30 +129,12 @@ Partial Public Class Code_Breaker_Form
 
     'Declares the variables to be used in program
     Public Current_Colour As Integer
-    ''' <summary>
-    ''' Integer fields start at 0, so Current_Try and Play_Mode read 0 until code sets them.
-    ''' </summary>
     Public Current_Try As Integer
     Public Play_Mode As Integer
     Public New_Width As Integer
-    ''' <summary>
-    ''' VB array bounds are upper limits, so Codes(4) holds five elements, indices 0 to 4, for a
-    ''' four-slot code; one index is spare, at 0 or at 4 depending on how the code counts.
-    ''' </summary>
     Public Codes(4) As Integer
-    ''' <summary>
-    ''' Tries(4) likewise has five elements, indices 0 to 4, not four.
-    ''' </summary>
     Public Tries(4) As Integer
-    ''' <summary>
-    ''' Colours(9) has ten elements, indices 0 to 9, while the palette shapes run Colour1 to Colour9
-    ''' and twelve colour fields are declared above.
-    ''' </summary>
     Public Colours(9) As System.Drawing.Color
-    ''' <summary>
-    ''' Typed as Object, so member calls on Bar are late-bound: they compile only with Option Strict
-    ''' Off, and a wrong member name fails at run time, not at build time.
-    ''' </summary>
     Public Bar As Object
 
 End Class
