@@ -456,7 +456,7 @@ Partial Class Code_Breaker_Form
         Me.Indicator41.FillGradientStyle = Microsoft.VisualBasic.PowerPacks.FillGradientStyle.BackwardDiagonal
         Me.Indicator41.FillStyle = Microsoft.VisualBasic.PowerPacks.FillStyle.Solid
         Me.Indicator41.Location = New System.Drawing.Point(58, 323)
-        Me.Indicator41.Name = "OvalShape88"
+        Me.Indicator41.Name = "Indicator41"
         Me.Indicator41.Size = New System.Drawing.Size(12, 12)
         '
         'Indicator42
@@ -918,7 +918,7 @@ Partial Class Code_Breaker_Form
         Me.Guess74.FillGradientStyle = Microsoft.VisualBasic.PowerPacks.FillGradientStyle.Central
         Me.Guess74.FillStyle = Microsoft.VisualBasic.PowerPacks.FillStyle.Solid
         Me.Guess74.Location = New System.Drawing.Point(213, 220)
-        Me.Guess74.Name = "OvalShape46"
+        Me.Guess74.Name = "Guess74"
         Me.Guess74.Size = New System.Drawing.Size(20, 20)
         '
         'Guess73
@@ -929,7 +929,7 @@ Partial Class Code_Breaker_Form
         Me.Guess73.FillGradientStyle = Microsoft.VisualBasic.PowerPacks.FillGradientStyle.Central
         Me.Guess73.FillStyle = Microsoft.VisualBasic.PowerPacks.FillStyle.Solid
         Me.Guess73.Location = New System.Drawing.Point(190, 220)
-        Me.Guess73.Name = "OvalShape45"
+        Me.Guess73.Name = "Guess73"
         Me.Guess73.Size = New System.Drawing.Size(20, 20)
         '
         'Indicator73
@@ -1182,7 +1182,7 @@ Partial Class Code_Breaker_Form
         Me.Indicator104.FillGradientStyle = Microsoft.VisualBasic.PowerPacks.FillGradientStyle.BackwardDiagonal
         Me.Indicator104.FillStyle = Microsoft.VisualBasic.PowerPacks.FillStyle.Solid
         Me.Indicator104.Location = New System.Drawing.Point(115, 125)
-        Me.Indicator104.Name = "OvalShape22"
+        Me.Indicator104.Name = "Indicator104"
         Me.Indicator104.Size = New System.Drawing.Size(12, 12)
         '
         'Indicator103
